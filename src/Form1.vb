@@ -106,6 +106,7 @@ Public Class Form1
         modelo()
         verificar()
     End Sub
+
     ''' <summary>
     ''' misturar runs before modelo here and in the Misturar handler.
     ''' </summary>

@@ -19,14 +19,10 @@ Public Class Form4
     End Sub
 
     ''' <summary>
-    ''' These are the same calls, in the same order, as in the Load handler.
+    ''' The same new game as in the Load handler.
     ''' </summary>
     Private Sub MisturarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MisturarToolStripMenuItem.Click
-        misturar3()
-        modelo3()
-        tempo = 0
-        Label1.Text = "Tempo = " & tempo
-        Timer1.Start()
+        recomecar()
     End Sub
 
     Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click
@@ -320,11 +316,15 @@ Public Class Form4
         modelo3()
         verificar3()
     End Sub
-    ''' <summary>
-    ''' misturar3 runs before modelo3 here and in the Misturar handler, and the clock starts again
-    ''' from 0.
-    ''' </summary>
+
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        recomecar()
+    End Sub
+
+    ''' <summary>
+    ''' A new game: misturar3 runs before modelo3, and the clock starts again from 0.
+    ''' </summary>
+    Private Sub recomecar()
         misturar3()
         modelo3()
         tempo = 0

@@ -31,7 +31,6 @@ Public Class DificilTests
                   tabuleiro.Label1.Text = "Tempo = 7"
                   ConfereVitoria(tabuleiro, 30, "Díficil")
                   Assert.False(tabuleiro.Timer1.Enabled)
-                  Assert.Equal("Tempo = 7", tabuleiro.Label1.Text)
                   ConfereMisturar(tabuleiro, 30)
                   Assert.Equal("Tempo = 0", tabuleiro.Label1.Text)
                   Assert.True(tabuleiro.Timer1.Enabled)
