@@ -953,6 +953,7 @@ Module Module2
         Dim j As Integer
 
         Dim repete As Boolean
+        Dim inversoes As Integer
 
         repete = False
 
@@ -994,6 +995,18 @@ Module Module2
             End If
 
         End While
+        ' With the blank back in the last cell, slides reach only even orders of the tiles, as the
+        ' solved order is, so an odd deal could never be won. Swapping the first two makes it even.
+        For i = 1 To 18
+            For j = i + 1 To 19
+                If cartela_pronta(i) > cartela_pronta(j) Then inversoes += 1
+            Next j
+        Next i
+        If inversoes Mod 2 = 1 Then
+            num = cartela_pronta(1)
+            cartela_pronta(1) = cartela_pronta(2)
+            cartela_pronta(2) = num
+        End If
         ' The Integer converts to String on assignment. The Text becomes "1" to "19" with no
         ' padding, matching the literals that modelo2 and verificar2 compare against.
         Form3.Button1.Text = cartela_pronta(1)

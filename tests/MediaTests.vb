@@ -22,6 +22,7 @@ Public Class MediaTests
                   Assert.Equal("Cliques = 250", tabuleiro.Label1.Text)
                   Assert.Equal(250, Module2.click)
                   ConfereDistribuido(tabuleiro, 20)
+                  ConfereMisturar(tabuleiro, 20)
               End Sub)
     End Sub
 

@@ -53,12 +53,14 @@ Module Tela
 
     ''' <summary>
     ''' A board as a deal leaves it: every tile enabled, 1 to total - 1 once each and the last tile
-    ''' blank.
+    ''' blank, in an even order, the only kind that slides back to the solved board.
     ''' </summary>
     Sub ConfereDistribuido(tabuleiro As Form, total As Integer)
         Dim atuais = Textos(tabuleiro, total)
         Assert.Equal(Resolvido(total).Take(total - 1).OrderBy(Function(t) t), atuais.Take(total - 1).OrderBy(Function(t) t))
         Assert.Equal("", atuais(total - 1))
+        Dim inversoes = Enumerable.Range(0, total - 1).Sum(Function(i) Enumerable.Range(i + 1, total - 2 - i).Count(Function(j) CInt(atuais(i)) > CInt(atuais(j))))
+        Assert.Equal(0, inversoes Mod 2)
         Assert.All(Enumerable.Range(1, total), Sub(n) Assert.True(Botao(tabuleiro, n).Enabled))
     End Sub
 
@@ -100,11 +102,14 @@ Module Tela
     End Sub
 
     ''' <summary>
-    ''' Misturar deals the board again and unlocks it.
+    ''' Misturar deals the board again and unlocks it, twenty times over so that an odd deal would
+    ''' show.
     ''' </summary>
     Sub ConfereMisturar(tabuleiro As Form, total As Integer)
-        tabuleiro.MainMenuStrip.Items(1).PerformClick()
-        ConfereDistribuido(tabuleiro, total)
+        For vez = 1 To 20
+            tabuleiro.MainMenuStrip.Items(1).PerformClick()
+            ConfereDistribuido(tabuleiro, total)
+        Next
     End Sub
 
     ''' <summary>
