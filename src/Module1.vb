@@ -228,7 +228,6 @@ Module Module1
         Dim r As Integer
         Dim i As Integer
         Dim rep As Boolean = False
-        Dim j, inversoes As Integer
         ' A new round must undo the lock set by verificar, or the shuffled board could not be
         ' played.
         Form1.Button1.Enabled = True
@@ -269,18 +268,8 @@ Module Module1
                 pos = pos + 1
             End If
         Loop
-        ' With the blank back in the last cell, slides reach only even orders of the tiles, as the
-        ' solved order is, so an odd deal could never be won. Swapping the first two makes it even.
-        For i = 1 To 7
-            For j = i + 1 To 8
-                If n(i) > n(j) Then inversoes = inversoes + 1
-            Next
-        Next
-        If inversoes Mod 2 = 1 Then
-            r = n(1)
-            n(1) = n(2)
-            n(2) = r
-        End If
+        ' An odd order could never be won, so acertarParidade makes the deal even.
+        acertarParidade(n, 8)
         ' The Integer becomes its text, "1" to "8", which is the form that modelo and verificar
         ' compare against.
         Form1.Button1.Text = n(1)

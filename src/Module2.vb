@@ -915,6 +915,25 @@ Module Module2
         End If
     End Sub
     ''' <summary>
+    ''' Makes a dealt order even: slots 1 to total hold the tiles 1 to total. With the blank back in
+    ''' the last cell, slides reach only even orders of the tiles, as the solved order is. When the
+    ''' count of pairs out of order is odd, swapping the first two tiles makes it even. The deals of
+    ''' all four boards call it.
+    ''' </summary>
+    Public Sub acertarParidade(cartela() As Integer, total As Integer)
+        Dim i, j, inversoes, guarda As Integer
+        For i = 1 To total - 1
+            For j = i + 1 To total
+                If cartela(i) > cartela(j) Then inversoes += 1
+            Next j
+        Next i
+        If inversoes Mod 2 = 1 Then
+            guarda = cartela(1)
+            cartela(1) = cartela(2)
+            cartela(2) = guarda
+        End If
+    End Sub
+    ''' <summary>
     ''' Starts a new game. It re-enables the tiles, resets the counter to 250 and deals 1 to 19 in
     ''' random order onto Button1 to Button19, with the blank on Button20.
     ''' </summary>
@@ -953,7 +972,6 @@ Module Module2
         Dim j As Integer
 
         Dim repete As Boolean
-        Dim inversoes As Integer
 
         repete = False
 
@@ -995,18 +1013,8 @@ Module Module2
             End If
 
         End While
-        ' With the blank back in the last cell, slides reach only even orders of the tiles, as the
-        ' solved order is, so an odd deal could never be won. Swapping the first two makes it even.
-        For i = 1 To 18
-            For j = i + 1 To 19
-                If cartela_pronta(i) > cartela_pronta(j) Then inversoes += 1
-            Next j
-        Next i
-        If inversoes Mod 2 = 1 Then
-            num = cartela_pronta(1)
-            cartela_pronta(1) = cartela_pronta(2)
-            cartela_pronta(2) = num
-        End If
+        ' An odd order could never be won, so acertarParidade makes the deal even.
+        acertarParidade(cartela_pronta, 19)
         ' The Integer converts to String on assignment. The Text becomes "1" to "19" with no
         ' padding, matching the literals that modelo2 and verificar2 compare against.
         Form3.Button1.Text = cartela_pronta(1)

@@ -82,7 +82,6 @@ Partial Module Module3
         Dim todos(30) As Integer
         Dim cont, jaexiste, sorteado As Integer
         Dim repetido As Boolean = False
-        Dim outro, inversoes As Integer
         jaexiste = 1
         todos(cont) = 1
         ' jaexiste is the next free slot, so the loop ends once slots 1 to 29 are filled.
@@ -108,18 +107,8 @@ Partial Module Module3
                 jaexiste = jaexiste + 1
             End If
         Loop
-        ' With the blank back in the last cell, slides reach only even orders of the tiles, as the
-        ' solved order is, so an odd deal could never be won. Swapping the first two makes it even.
-        For cont = 1 To 28
-            For outro = cont + 1 To 29
-                If todos(cont) > todos(outro) Then inversoes = inversoes + 1
-            Next
-        Next
-        If inversoes Mod 2 = 1 Then
-            sorteado = todos(1)
-            todos(1) = todos(2)
-            todos(2) = sorteado
-        End If
+        ' An odd order could never be won, so acertarParidade makes the deal even.
+        acertarParidade(todos, 29)
         ' The integers become text such as "7", the same form verificar3 compares against.
         Form4.Button1.Text = todos(1)
         Form4.Button2.Text = todos(2)

@@ -194,7 +194,6 @@ Partial Module Module4
         Dim LimiteSuperior As Integer
         Dim NumAleatorio As Integer 'Recebe o número randomico'
         Dim result As Boolean 'quando encontrar um valor igual, será true'
-        Dim outro, inversoes As Integer
         ' Must start False. It must also go back to False after each repeated draw, or every later
         ' draw would be rejected and the loop would never end.
         result = False
@@ -228,18 +227,8 @@ Partial Module Module4
                 LimiteSuperior = LimiteSuperior + 1
             End If
         End While
-        ' With the blank back in the last cell, slides reach only even orders of the tiles, as the
-        ' solved order is, so an odd deal could never be won. Swapping the first two makes it even.
-        For indice = 1 To 52
-            For outro = indice + 1 To 53
-                If arr(indice) > arr(outro) Then inversoes = inversoes + 1
-            Next
-        Next
-        If inversoes Mod 2 = 1 Then
-            NumAleatorio = arr(1)
-            arr(1) = arr(2)
-            arr(2) = NumAleatorio
-        End If
+        ' An odd order could never be won, so acertarParidade makes the deal even.
+        acertarParidade(arr, 53)
 
         ' Each Integer is turned into text such as "7" when it is assigned. This is the same
         ' format verificar4 compares against.
