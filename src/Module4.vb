@@ -216,7 +216,7 @@ Partial Module Module4
                     result = True
                     Exit For
                 End If
-                'Random (ü, randomiza. Int( ü, ícnvert para inteira'
+                'Randomize() randomiza, Int() converte para inteiro'
 
             Next
             ' On a repeat, LimiteSuperior is not advanced, so the same slot is drawn again.
