@@ -80,19 +80,19 @@ Partial Module Module3
         Form4.Button29.Enabled = True
         Form4.Button30.Enabled = True
         Dim todos(30) As Integer
-        Dim cont, jaexiste, sorteado As Integer
+        Dim cont, posicao, sorteado As Integer
         Dim repetido As Boolean = False
-        jaexiste = 1
+        posicao = 1
         todos(cont) = 1
-        ' jaexiste is the next free slot, so the loop ends once slots 1 to 29 are filled.
-        Do Until jaexiste > 29
+        ' posicao is the next free slot, so the loop ends once slots 1 to 29 are filled.
+        Do Until posicao > 29
             Randomize()
             ' Rnd is in [0, 1), so this gives 1 to 29; for example, Rnd = 0.999 gives Int(29.971)
             ' = 29.
             sorteado = Int((29 * Rnd()) + 1)
-            ' The scan includes the still-empty slot jaexiste, which holds 0 and never matches a
+            ' The scan includes the still-empty slot posicao, which holds 0 and never matches a
             ' draw.
-            For cont = 1 To jaexiste
+            For cont = 1 To posicao
                 If todos(cont) = sorteado Then
                     repetido = True
                     Exit For
@@ -103,8 +103,8 @@ Partial Module Module3
             If repetido Then
                 repetido = False
             Else
-                todos(jaexiste) = sorteado
-                jaexiste = jaexiste + 1
+                todos(posicao) = sorteado
+                posicao = posicao + 1
             End If
         Loop
         ' An odd order could never be won, so acertarParidade makes the deal even.

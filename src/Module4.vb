@@ -193,10 +193,10 @@ Partial Module Module4
         Dim arr(54) As Integer
         Dim LimiteSuperior As Integer
         Dim NumAleatorio As Integer 'Recebe o número randomico'
-        Dim result As Boolean 'quando encontrar um valor igual, será true'
+        Dim repetido As Boolean 'quando encontrar um valor igual, será true'
         ' Must start False. It must also go back to False after each repeated draw, or every later
         ' draw would be rejected and the loop would never end.
-        result = False
+        repetido = False
         LimiteSuperior = 1
         arr(indice) = 1
 
@@ -213,15 +213,15 @@ Partial Module Module4
             ' is never 0, so it never counts as a repeat.
             For indice = 1 To LimiteSuperior
                 If arr(indice) = NumAleatorio Then
-                    result = True
+                    repetido = True
                     Exit For
                 End If
                 'Randomize() randomiza, Int() converte para inteiro'
 
             Next
             ' On a repeat, LimiteSuperior is not advanced, so the same slot is drawn again.
-            If result = True Then
-                result = False
+            If repetido = True Then
+                repetido = False
             Else
                 arr(LimiteSuperior) = NumAleatorio
                 LimiteSuperior = LimiteSuperior + 1
